@@ -14,7 +14,7 @@ Public Class Form1
             textbox.Multiline = True
 
             ' StartupPath has no trailing backslash, so each file name starts with one.
-            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\AIEncryptor.DLL") Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\AIEncryptor.dll") Then
             Else
 
                 ' Timer1 is enabled in the designer and MsgBox keeps the message loop running, so

@@ -36,7 +36,7 @@ Public Class Form1
         End If
 
         Dim PNFile As New StreamReader(Application.StartupPath & "\pnsb.dll")
-        Label5.Text = PNFile.ReadToEnd
+        Label5.Text = PNFile.ReadLine
         PNFile.Close()
 
         Me.Text = Label5.Text & " | " & "SetupBox By Tortevia Bratefen"
@@ -57,12 +57,12 @@ Public Class Form1
             'No Audio/Midi File
         End If
 
-        Welcome.BackgroundImage = Image.FromFile(Application.StartupPath & "\tcwsb.sbpix")
-        License.BackgroundImage = Image.FromFile(Application.StartupPath & "\tclsb.sbpix")
-        Installation.BackgroundImage = Image.FromFile(Application.StartupPath & "\tcisb.sbpix")
-        Confirmation.BackgroundImage = Image.FromFile(Application.StartupPath & "\tccsb.sbpix")
-        Installing.BackgroundImage = Image.FromFile(Application.StartupPath & "\tcinsb.sbpix")
-        Finish.BackgroundImage = Image.FromFile(Application.StartupPath & "\tcfsb.sbpix")
+        Welcome.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "tcwsb.sbpix"))
+        License.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "tclsb.sbpix"))
+        Installation.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "tcisb.sbpix"))
+        Confirmation.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "tccsb.sbpix"))
+        Installing.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "tcinsb.sbpix"))
+        Finish.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "tcfsb.sbpix"))
 
         Label6.Font = CustomFont.GetInstance(14, FontStyle.Bold)
         Label1.Font = CustomFont.GetInstance(10, FontStyle.Regular)
@@ -143,7 +143,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If TabControl1.SelectedIndex = 3 Then
             GlassButton2.Enabled = True
         Else
