@@ -274,11 +274,11 @@ Partial Class Form1
         '
         Me.AiEncryptor1.FileDecryptExtension = "sbf"
         Me.AiEncryptor1.FileEncryptExtension = "sbfe"
-        Me.AiEncryptor1.HashType = AcceleratedIdeas.AIEncryptor.AIHashTypes.SHA1
-        Me.AiEncryptor1.InitVector = "<INIT_VECTOR>"
-        Me.AiEncryptor1.PassPhrase = "<PASS_PHRASE>"
+        Me.AiEncryptor1.HashType = AcceleratedIdeas.AIEncryptor.AIHashTypes.HashSHA512
+        Me.AiEncryptor1.InitVector = "@1B2c3D4e5F6g7H8"
+        Me.AiEncryptor1.PassPhrase = "YOUR_PASSPHRASE"
         Me.AiEncryptor1.PassPhraseStrength = 5
-        Me.AiEncryptor1.SaltValue = "<SALT_VALUE>"
+        Me.AiEncryptor1.SaltValue = "SetupBox"
         '
         'OpenFileDialog2
         '

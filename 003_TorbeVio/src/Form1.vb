@@ -159,8 +159,8 @@ Public Class Form1
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "\files.sbf") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\files.sbf")
             End If
-            If My.Computer.FileSystem.FileExists(Application.StartupPath + "\AllOk.txt") Then
-                My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\AllOk.txt")
+            If My.Computer.FileSystem.FileExists(Application.StartupPath + "\AllOK.txt") Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\AllOK.txt")
             End If
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "\sbupdate.txt") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\sbupdate.txt")
@@ -409,11 +409,11 @@ Public Class Form1
                                                     ' reads these lines, so they must stay byte-for-byte
                                                     ' the same.
                                                     Dim writer4 As New StreamWriter(Application.StartupPath + "\Your Setup\sblc.dll")
-                                                    writer4.WriteLine("jytry4dgfjkeytr/3dsfg4==")
+                                                    writer4.Write("jytry4dgfjkeytr/3dsfg4==" & vbCrLf)
                                                     writer4.Close()
                                                 Else
                                                     Dim writer5 As New StreamWriter(Application.StartupPath + "\Your Setup\sblc.dll")
-                                                    writer5.WriteLine("ab4gdth3ytr/3dsfg4==")
+                                                    writer5.Write("ab4gdth3ytr/3dsfg4==" & vbCrLf)
                                                     writer5.Close()
                                                 End If
                                                 ' The software title goes to pnsb.dll and the
@@ -428,7 +428,7 @@ Public Class Form1
                                                 ' Build without "New" throws here, because the
                                                 ' targets already exist, and the error is logged.
                                                 My.Computer.FileSystem.CopyFile(Application.StartupPath + "\engine.exe", Application.StartupPath + "\Your Setup\Setup.exe")
-                                                My.Computer.FileSystem.CopyFile(Application.StartupPath + "\AIEncryptor.DLL", Application.StartupPath + "\Your Setup\AIEncryptor.DLL")
+                                                My.Computer.FileSystem.CopyFile(Application.StartupPath + "\AIEncryptor.dll", Application.StartupPath + "\Your Setup\AIEncryptor.dll")
                                                 My.Computer.FileSystem.CopyFile(Application.StartupPath + "\AxInterop.WMPLib.dll", Application.StartupPath + "\Your Setup\AxInterop.WMPLib.dll")
                                                 My.Computer.FileSystem.CopyFile(Application.StartupPath + "\Interop.WMPLib.dll", Application.StartupPath + "\Your Setup\Interop.WMPLib.dll")
                                                 My.Computer.FileSystem.CopyFile(Application.StartupPath + "\sb.exe", Application.StartupPath + "\Your Setup\sb.exe")
@@ -438,7 +438,7 @@ Public Class Form1
                                                 ' AllOK.txt, so the timer is started before the
                                                 ' launch.
                                                 Timer1.Start()
-                                                Dim myshell4 = Shell(Application.StartupPath & "\compiler.exe", AppWinStyle.MinimizedFocus)
+                                                Dim myshell4 = Shell(Application.StartupPath & "\Compiler.exe", AppWinStyle.MinimizedFocus)
                                             Else
                                                 MsgBox("Fill Out Full Form First!", MsgBoxStyle.Critical)
                                             End If
@@ -526,6 +526,7 @@ Public Class Form1
                 ' copied, then the original is deleted.
                 My.Computer.FileSystem.CopyFile(Application.StartupPath + "\files.sbf", Application.StartupPath + "\Your Setup\files.sbfh")
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\files.sbf")
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\AllOK.txt")
                 ' Components is needed only while compiler.exe runs and is removed once it reports
                 ' completion.
                 My.Computer.FileSystem.DeleteDirectory(Application.StartupPath + "\Components", FileIO.DeleteDirectoryOption.DeleteAllContents)
