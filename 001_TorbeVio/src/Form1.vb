@@ -295,7 +295,7 @@ Public Class Form1
         ' sbm.exe is run only after the bar is full. End then quits the launcher without waiting
         ' for it.
         If ProgressBar1.Value >= ProgressBar1.Maximum Then
-            Shell(Application.StartupPath & "\sbm.exe", vbNormalFocus)
+            Shell(IO.Path.Combine(Application.StartupPath, "sbm.exe"), vbNormalFocus)
             End
         Else
             ProgressBar1.Value += x.Next(1, 10)

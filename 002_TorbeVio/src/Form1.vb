@@ -156,7 +156,7 @@ Public Class Form1
             Timer4.Stop()
             AiEncryptor1.DecryptFile(Application.StartupPath & "\files.sbfe")
             Timer7.Start()
-            Dim var = Shell(Application.StartupPath & "\Decompiler.exe", AppWinStyle.NormalFocus)
+            Dim var = Shell(IO.Path.Combine(Application.StartupPath, "Decompiler.exe"), AppWinStyle.NormalFocus)
         End If
     End Sub
 
@@ -175,7 +175,7 @@ Public Class Form1
             Timer7.Stop()
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\sbre.exe") Then
-                Dim var = Shell(Application.StartupPath & "\sbre.exe", AppWinStyle.NormalFocus)
+                Dim var = Shell(IO.Path.Combine(Application.StartupPath, "sbre.exe"), AppWinStyle.NormalFocus)
             End If
 
             My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\AllOk.txt")

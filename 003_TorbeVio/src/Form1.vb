@@ -438,7 +438,7 @@ Public Class Form1
                                                 ' AllOK.txt, so the timer is started before the
                                                 ' launch.
                                                 Timer1.Start()
-                                                Dim myshell4 = Shell(Application.StartupPath & "\Compiler.exe", AppWinStyle.MinimizedFocus)
+                                                Dim myshell4 = Shell(IO.Path.Combine(Application.StartupPath, "Compiler.exe"), AppWinStyle.MinimizedFocus)
                                             Else
                                                 MsgBox("Fill Out Full Form First!", MsgBoxStyle.Critical)
                                             End If

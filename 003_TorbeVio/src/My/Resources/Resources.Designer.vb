@@ -42,7 +42,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The minimise button (a blank placeholder).
+        '''  The minimise button (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property m() As System.Drawing.Bitmap
             Get
@@ -52,7 +52,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The minimise button under the mouse (a blank placeholder).
+        '''  The minimise button under the mouse (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property m2() As System.Drawing.Bitmap
             Get
@@ -62,7 +62,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The minimise button pressed (a blank placeholder).
+        '''  The minimise button pressed (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property m3() As System.Drawing.Bitmap
             Get
@@ -72,7 +72,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The close button (a blank placeholder).
+        '''  The close button (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property x() As System.Drawing.Bitmap
             Get
@@ -82,7 +82,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The close button under the mouse (a blank placeholder).
+        '''  The close button under the mouse (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property x2() As System.Drawing.Bitmap
             Get
@@ -92,7 +92,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The close button pressed (a blank placeholder).
+        '''  The close button pressed (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property x3() As System.Drawing.Bitmap
             Get
@@ -102,7 +102,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example Welcome background (a blank placeholder).
+        '''  The example Welcome background (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property welcome() As System.Drawing.Bitmap
             Get
@@ -112,7 +112,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example License background with a licence (a blank placeholder).
+        '''  The example License background with a licence (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property license_yes() As System.Drawing.Bitmap
             Get
@@ -122,7 +122,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example License background without a licence (a blank placeholder).
+        '''  The example License background without a licence (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property license_not() As System.Drawing.Bitmap
             Get
@@ -132,7 +132,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example Installation background (a blank placeholder).
+        '''  The example Installation background (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property installation() As System.Drawing.Bitmap
             Get
@@ -142,7 +142,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example Confirmation background (a blank placeholder).
+        '''  The example Confirmation background (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property comfirmation() As System.Drawing.Bitmap
             Get
@@ -152,7 +152,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example Installing background (a blank placeholder).
+        '''  The example Installing background (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property installing() As System.Drawing.Bitmap
             Get
@@ -162,7 +162,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  The example Finish background (a blank placeholder).
+        '''  The example Finish background (a blank placeholder of its own colour).
         '''</summary>
         Friend ReadOnly Property finish() As System.Drawing.Bitmap
             Get
