@@ -107,7 +107,7 @@ Public Module Desktop
         Do
             Dim found As List(Of Win) = Named(name)
             If found.Count > index Then Return found(index)
-            If DateTime.Now > deadline Then Throw New TimeoutException("no window """ & name & """")
+            If DateTime.Now > deadline Then Throw New TimeoutException("no window """ & name & """ among: " & String.Join(" | ", Windows().Select(Function(w) w.Name)))
             Thread.Sleep(250)
         Loop
     End Function
@@ -154,15 +154,17 @@ Public Module Desktop
     End Sub
 
     ''' <summary>
-    ''' Answers Mono's FolderBrowserDialog, a tree from Desktop with no text box: from Desktop, down
-    ''' to Personal (the program's HOME), open it, down to its first folder, OK.
+    ''' Answers Mono's FolderBrowserDialog, a tree from Desktop with no text box: a click on Desktop,
+    ''' down to Personal (the program's HOME), into its first folder, OK.
     ''' </summary>
     Public Sub ChooseFirstFolderOfHome()
-        WaitFor("OK")
+        Dim dialog As Win = WaitFor("Browse For Folder")
         Thread.Sleep(1000)
+        ClickAt(dialog.X + 80, dialog.Y + 70)
         Key("Down")
+        ' Right opens a closed node and goes into an open one, so twice ends on the first folder.
         Key("Right")
-        Key("Down")
+        Key("Right")
         Click("OK")
     End Sub
 
