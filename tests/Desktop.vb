@@ -85,13 +85,11 @@ Public Module Desktop
     ''' <summary>Every named window on the display, top-level windows and controls alike.</summary>
     Public Function Windows() As List(Of Win)
         Dim found As New List(Of Win)
-        Dim pattern As New Regex("^\s*(0x[0-9a-f]+) ""(.*)"": \(.*\)\s+(\d+)x(\d+)\+-?\d+\+-?\d+\s+\+(-?\d+)\+(-?\d+)\s*$")
-        For Each line As String In Run("xwininfo", "-root -tree").Split(ControlChars.Lf)
-            Dim m As Match = pattern.Match(line)
-            If m.Success Then
-                found.Add(New Win With {.Id = New IntPtr(Convert.ToInt64(m.Groups(1).Value, 16)), .Name = m.Groups(2).Value,
-                    .Width = CInt(m.Groups(3).Value), .Height = CInt(m.Groups(4).Value), .X = CInt(m.Groups(5).Value), .Y = CInt(m.Groups(6).Value)})
-            End If
+        ' A text box's name keeps its line breaks, so a name may run over several lines.
+        Dim pattern As New Regex("(0x[0-9a-f]+) ""(.*?)"": \([^)]*\)\s+(\d+)x(\d+)\+-?\d+\+-?\d+\s+\+(-?\d+)\+(-?\d+)", RegexOptions.Singleline)
+        For Each m As Match In pattern.Matches(Run("xwininfo", "-root -tree"))
+            found.Add(New Win With {.Id = New IntPtr(Convert.ToInt64(m.Groups(1).Value, 16)), .Name = m.Groups(2).Value,
+                .Width = CInt(m.Groups(3).Value), .Height = CInt(m.Groups(4).Value), .X = CInt(m.Groups(5).Value), .Y = CInt(m.Groups(6).Value)})
         Next
         Return found
     End Function
