@@ -49,6 +49,9 @@ Public Module Desktop
 
     Private ReadOnly started As New List(Of Process)
 
+    ' What the started programs wrote to standard error, for the failures' messages.
+    Public ReadOnly Output As New Text.StringBuilder
+
     ''' <summary>Starts a program under mono, with its working folder and, if given, a HOME of its own.</summary>
     Public Function Start(ByVal program As String, ByVal workingFolder As String, Optional ByVal home As String = Nothing) As Process
         Dim info As New ProcessStartInfo("mono", """" & program & """")
@@ -56,7 +59,10 @@ Public Module Desktop
         info.WorkingDirectory = workingFolder
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         If home IsNot Nothing Then info.EnvironmentVariables("HOME") = home
+        info.RedirectStandardError = True
         Dim proc As Process = Process.Start(info)
+        AddHandler proc.ErrorDataReceived, Sub(sender, e) If e.Data IsNot Nothing Then SyncLock Output : Output.AppendLine(e.Data) : End SyncLock
+        proc.BeginErrorReadLine()
         started.Add(proc)
         Return proc
     End Function
@@ -67,6 +73,7 @@ Public Module Desktop
             If Not proc.HasExited Then proc.Kill()
         Next
         started.Clear()
+        Output.Clear()
         Run("pkill", "-f sbtest-")
         Thread.Sleep(300)
     End Sub
@@ -105,7 +112,7 @@ Public Module Desktop
         Do
             Dim found As List(Of Win) = Named(name)
             If found.Count > index Then Return found(index)
-            If DateTime.Now > deadline Then Throw New TimeoutException("no window """ & name & """ among: " & String.Join(" | ", Windows().Select(Function(w) w.Name)))
+            If DateTime.Now > deadline Then Throw New TimeoutException("no window """ & name & """ among: " & String.Join(" | ", Windows().Select(Function(w) w.Name)) & vbLf & Output.ToString())
             Thread.Sleep(250)
         Loop
     End Function

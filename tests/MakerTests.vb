@@ -7,7 +7,7 @@ Imports Xunit
 ''' The setup maker (sbm.exe), run from a copy of the build folder with a HOME of the test's own
 ''' whose first folder, "files", is the folder of files that the folder dialog picks.
 ''' </summary>
-Public Class MakerTests
+Public MustInherit Class MakerSession
     Implements IDisposable
 
     Protected ReadOnly Folder As String = CopyOfBuild()
@@ -83,6 +83,12 @@ Public Class MakerTests
             Assert.Equal(File.ReadAllBytes(expected & name), File.ReadAllBytes(actual & name))
         Next
     End Sub
+
+End Class
+
+''' <summary>The maker's jobs, M1 to M15.</summary>
+Public Class MakerTests
+    Inherits MakerSession
 
     ' M1: the start empties "Your Setup" and removes the leftovers of an earlier run.
     <Fact>
