@@ -62,11 +62,18 @@ Public Class EngineTests
     End Function
 
     ''' <summary>Clicks into the text box at an offset (in the designer's units) from a label, and types.</summary>
-    Private Sub TypeBeside(ByVal label As String, ByVal dx As Integer, ByVal dy As Integer, ByVal text As String)
+    Friend Shared Sub TypeBeside(ByVal window As Win, ByVal label As String, ByVal dx As Integer, ByVal dy As Integer, ByVal text As String)
         Dim w As Win = WaitFor(label)
-        ClickAt(w.X + dx * Window.Width \ 690, w.Y + dy * Window.Height \ 448)
+        ClickAt(w.X + dx * window.Width \ 690, w.Y + dy * window.Height \ 448)
         TypeText(text)
     End Sub
+
+    ' Clicks Verify and reads the colour of the image beside it.
+    Friend Shared Function VerifiedImage(ByVal window As Win) As String
+        Dim verify As Win = WaitFor("Verify")
+        Click("Verify")
+        Return PixelAt(verify.X + 96 * window.Width \ 690, verify.Y - 16 * window.Height \ 448)
+    End Function
 
     Private Sub NextPage(ByVal heading As String)
         Click("N&ext >")
@@ -137,12 +144,10 @@ Public Class EngineTests
     Public Sub VerifyRefusesAWrongLicence(ByVal name As String, ByVal code As String, ByVal licence As String)
         StartSetup(LayOutPackage(Licensed))
         NextPage("License Details")
-        TypeBeside("&Name:", 150, 9, name)
-        TypeBeside("C&ode:", 118, 8, code)
-        TypeBeside("Li&cense:", 227, 9, licence)
-        Dim verify As Win = WaitFor("Verify")
-        Click("Verify")
-        Assert.Equal("220,0,0", PixelAt(verify.X + 96 * Window.Width \ 690, verify.Y - 16 * Window.Height \ 448))
+        TypeBeside(Window, "&Name:", 150, 9, name)
+        TypeBeside(Window, "C&ode:", 118, 8, code)
+        TypeBeside(Window, "Li&cense:", 227, 9, licence)
+        Assert.Equal("220,0,0", VerifiedImage(Window))
         NextStays("License Details", "Choose Installation Distination")
     End Sub
 

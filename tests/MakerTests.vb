@@ -69,6 +69,18 @@ Public MustInherit Class MakerSession
         ChooseFilesFolder()
     End Sub
 
+    ' Music, the registry file, the extra exe and the batch file, each through its own dialog.
+    Protected Sub AddExtras(ByVal music As String, ByVal registry As String, ByVal program As String, ByVal batch As String)
+        Click("Add Music")
+        OpenFile("Select Music", music)
+        Click("Add Registry")
+        OpenFile("Open", registry)
+        Click("Add Aditional file(*.exe) to open automaticlly at install")
+        OpenFile("Open", program)
+        Click("Add Aditional file(*.bat) to open automaticlly at install")
+        OpenFile("Open", batch)
+    End Sub
+
     ''' <summary>Build, answered once the "Build" message shows.</summary>
     Protected Sub BuildPackage()
         Click("Build")
@@ -242,14 +254,7 @@ Public Class MakerTests
         Next
         StartMaker()
 
-        Click("Add Music")
-        OpenFile("Select Music", Path.Combine(extras, "song.mp3"))
-        Click("Add Registry")
-        OpenFile("Open", Path.Combine(extras, "keys.reg"))
-        Click("Add Aditional file(*.exe) to open automaticlly at install")
-        OpenFile("Open", Path.Combine(extras, "tool.exe"))
-        Click("Add Aditional file(*.bat) to open automaticlly at install")
-        OpenFile("Open", Path.Combine(extras, "script.bat"))
+        AddExtras(Path.Combine(extras, "song.mp3"), Path.Combine(extras, "keys.reg"), Path.Combine(extras, "tool.exe"), Path.Combine(extras, "script.bat"))
 
         Assert.Equal("content of song.mp3", File.ReadAllText(Path.Combine(Package, "midi.mp3")))
         Assert.Equal("content of keys.reg", File.ReadAllText(Path.Combine(Package, "Test.reg")))
