@@ -30,6 +30,20 @@ Public Class LauncherTests
         Assert.False(Directory.Exists(Path.Combine(folder, "Your Setup")))
     End Sub
 
+    ' With no crash log to append to, the crash box still shows and the launcher quits.
+    <Fact>
+    Public Sub MissingPartWithNoCrashLogStillShowsTheCrashBox()
+        Dim folder As String = CopyOfBuild()
+        File.Delete(Path.Combine(folder, "sbupdate.dll"))
+        File.Delete(Path.Combine(folder, "CrashBox.dll"))
+
+        Dim launcher As Process = Start(Path.Combine(folder, "SetupBox Launcher.exe"), folder)
+        WaitFor("Setupbox")
+        Key("Return")
+
+        Assert.True(Ends(launcher))
+    End Sub
+
     ' The parts are checked in order and the first one missing ends the checks.
     <Fact>
     Public Sub OnlyTheFirstMissingPartIsLogged()

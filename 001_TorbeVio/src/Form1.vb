@@ -256,23 +256,27 @@ Public Class Form1
         Catch ex As Exception
 
             ' Any error during the checks is logged under the launcher's own name instead of a
-            ' component's name.
+            ' component's name. If the log itself can't be read or written, the crash box still
+            ' shows.
             Timer1.Stop()
 
             Dim textbox As New TextBox
             textbox.Multiline = True
 
-            Dim dump1 As New StreamReader(Application.StartupPath & "\CrashBox.dll")
-            textbox.Text = dump1.ReadToEnd()
-            dump1.Close()
-            dump1.Dispose()
+            Try
+                Dim dump1 As New StreamReader(Application.StartupPath & "\CrashBox.dll")
+                textbox.Text = dump1.ReadToEnd()
+                dump1.Close()
+                dump1.Dispose()
 
-            textbox.AppendText(vbNewLine & My.Computer.Clock.LocalTime & " - SetupBox Launcher.exe ")
+                textbox.AppendText(vbNewLine & My.Computer.Clock.LocalTime & " - SetupBox Launcher.exe ")
 
-            'Dump crash into file
-            Dim sw As New StreamWriter(Application.StartupPath & "\CrashBox.dll")
-            sw.WriteLine(textbox.Text)
-            sw.Close()
+                'Dump crash into file
+                Dim sw As New StreamWriter(Application.StartupPath & "\CrashBox.dll")
+                sw.WriteLine(textbox.Text)
+                sw.Close()
+            Catch
+            End Try
 
             MsgBox("SetupBox Crashed!!" & vbNewLine & "REINSTALL Application May FIX This PROBLEM!", MsgBoxStyle.Critical, "Setupbox")
             End
