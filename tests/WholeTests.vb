@@ -19,7 +19,7 @@ Public Class WholeTests
     End Function
 
     ' The chain, and E5: every extra of the maker reaches the installed machine, and the files land
-    ' in the default destination byte for byte.
+    ' in the default destination byte for byte, over an earlier install.
     <Fact>
     Public Sub BuiltPackageInstallsItsFilesAndRunsItsExtras()
         Dim extras As String = NewFolder()
@@ -38,6 +38,9 @@ Public Class WholeTests
 
         Dim machine As String = NewFolder()
         Dim user As String = NewFolder()
+        ' A file of an earlier install in the destination is replaced.
+        Directory.CreateDirectory(Path.Combine(machine, "C:", "Program Files", "ChainApp"))
+        File.WriteAllText(Path.Combine(machine, "C:", "Program Files", "ChainApp", "readme.txt"), "an earlier install's file")
         Dim setup As Process = StartSetup("ChainApp", machine, user)
         Click("N&ext >")
         WaitFor("Choose Installation Distination")

@@ -190,14 +190,15 @@ Public Class Form1
             End If
 
             Timer5.Start()
-            My.Computer.FileSystem.MoveDirectory(Application.StartupPath & "\Components", Label12.Text)
+            My.Computer.FileSystem.MoveDirectory(Application.StartupPath & "\Components", Label12.Text, True)
         End If
 
     End Sub
 
     Private Sub GlassButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton6.Click
-        FolderBrowserDialog1.ShowDialog()
-        Label3.Text = FolderBrowserDialog1.SelectedPath & "\" & Label5.Text
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            Label3.Text = FolderBrowserDialog1.SelectedPath & "\" & Label5.Text
+        End If
     End Sub
 
     Private Sub GlassButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton5.Click
