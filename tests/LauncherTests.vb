@@ -12,6 +12,14 @@ Public Class LauncherTests
         EndAll()
     End Sub
 
+    ' Starts the launcher in that folder, answers its crash box and checks that it quits.
+    Private Sub CrashBoxShowsAndTheLauncherQuits(ByVal folder As String)
+        Dim launcher As Process = Start(Path.Combine(folder, "SetupBox Launcher.exe"), folder)
+        WaitFor("Setupbox")
+        Key("Return")
+        Assert.True(Ends(launcher))
+    End Sub
+
     ' L2: a part missing is appended to the crash log after its old text, the crash box shows, and
     ' the launcher quits once it is answered.
     <Fact>
@@ -20,11 +28,7 @@ Public Class LauncherTests
         File.Delete(Path.Combine(folder, "sbupdate.dll"))
         File.WriteAllText(Path.Combine(folder, "CrashBox.dll"), "old entry")
 
-        Dim launcher As Process = Start(Path.Combine(folder, "SetupBox Launcher.exe"), folder)
-        WaitFor("Setupbox")
-        Key("Return")
-
-        Assert.True(Ends(launcher))
+        CrashBoxShowsAndTheLauncherQuits(folder)
         Dim log As String = File.ReadAllText(Path.Combine(folder, "CrashBox.dll"))
         Assert.Matches("^old entry\r\n.+ - sbupdate\.dll \r?\n$", log)
         Assert.False(Directory.Exists(Path.Combine(folder, "Your Setup")))
@@ -37,11 +41,7 @@ Public Class LauncherTests
         File.Delete(Path.Combine(folder, "sbupdate.dll"))
         File.Delete(Path.Combine(folder, "CrashBox.dll"))
 
-        Dim launcher As Process = Start(Path.Combine(folder, "SetupBox Launcher.exe"), folder)
-        WaitFor("Setupbox")
-        Key("Return")
-
-        Assert.True(Ends(launcher))
+        CrashBoxShowsAndTheLauncherQuits(folder)
     End Sub
 
     ' The parts are checked in order and the first one missing ends the checks.
@@ -51,11 +51,7 @@ Public Class LauncherTests
         File.Delete(Path.Combine(folder, "sbupdate.dll"))
         File.Delete(Path.Combine(folder, "AIEncryptor.dll"))
 
-        Dim launcher As Process = Start(Path.Combine(folder, "SetupBox Launcher.exe"), folder)
-        WaitFor("Setupbox")
-        Key("Return")
-
-        Assert.True(Ends(launcher))
+        CrashBoxShowsAndTheLauncherQuits(folder)
         Dim log As String = File.ReadAllText(Path.Combine(folder, "CrashBox.dll"))
         Assert.Contains(" - AIEncryptor.DLL ", log)
         Assert.DoesNotContain("sbupdate.dll", log)

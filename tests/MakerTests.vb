@@ -139,6 +139,18 @@ Public Class MakerTests
         Assert.Equal(before.Y + 40, after.Y)
     End Sub
 
+    ' Moves the mouse onto that point and presses there, checking its colour under the mouse and
+    ' while pressed.
+    Private Sub HoverAndPress(ByVal x As Integer, ByVal y As Integer, ByVal hover As String, ByVal press As String)
+        Run("xdotool", "mousemove " & x & " " & y)
+        Thread.Sleep(1500)
+        Assert.Equal(hover, PixelAt(x, y))
+        Run("xdotool", "mousedown 1")
+        Thread.Sleep(500)
+        Assert.Equal(press, PixelAt(x, y))
+        Run("xdotool", "mouseup 1")
+    End Sub
+
     ' M3: the minimise and close pictures change under the mouse and when pressed; close quits.
     <Fact>
     Public Sub MinimiseAndCloseButtonsShowHoverAndPressImages()
@@ -150,24 +162,12 @@ Public Class MakerTests
         Dim closeY As Integer = form.Y + form.Height * (18 + 17) \ 485
 
         Assert.Equal("64,64,64", PixelAt(minimiseX, minimiseY))
-        Run("xdotool", "mousemove " & minimiseX & " " & minimiseY)
-        Thread.Sleep(1500)
-        Assert.Equal("128,128,128", PixelAt(minimiseX, minimiseY))
-        Run("xdotool", "mousedown 1")
-        Thread.Sleep(500)
-        Assert.Equal("192,192,192", PixelAt(minimiseX, minimiseY))
-        Run("xdotool", "mouseup 1")
+        HoverAndPress(minimiseX, minimiseY, "128,128,128", "192,192,192")
         Run("xdotool", "mousemove " & form.X + 400 & " " & form.Y + 20)
         Thread.Sleep(800)
         Assert.Equal("64,64,64", PixelAt(minimiseX, minimiseY))
 
-        Run("xdotool", "mousemove " & closeX & " " & closeY)
-        Thread.Sleep(1500)
-        Assert.Equal("192,0,0", PixelAt(closeX, closeY))
-        Run("xdotool", "mousedown 1")
-        Thread.Sleep(500)
-        Assert.Equal("255,0,0", PixelAt(closeX, closeY))
-        Run("xdotool", "mouseup 1")
+        HoverAndPress(closeX, closeY, "192,0,0", "255,0,0")
         Assert.True(Ends(maker))
     End Sub
 
