@@ -88,7 +88,7 @@ Public Class EngineTests
         Assert.Empty(Named(nextHeading))
     End Sub
 
-    ' E1: the title, the licence text and the backgrounds come from the package; music is handed to
+    ' The title, the licence text and the backgrounds come from the package; music is handed to
     ' the player; the freeware line lets Next through the License page.
     <Fact>
     Public Sub StartShowsThePackagesTitleLicenceAndBackgrounds()
@@ -102,7 +102,7 @@ Public Class EngineTests
         NextPage("Choose Installation Distination")
     End Sub
 
-    ' E1: without lagmt.dll the default text shows; the licensed line keeps Next disabled.
+    ' Without lagmt.dll the default text shows; the licensed line keeps Next disabled.
     <Fact>
     Public Sub LicensedPackageWithoutLicenceTextStopsAtTheLicensePage()
         StartSetup(LayOutPackage(Licensed))
@@ -111,7 +111,7 @@ Public Class EngineTests
         NextStays("License Details", "Choose Installation Distination")
     End Sub
 
-    ' E2: Next through the pages, Back from Confirmation only, the close box refused, Cancel quits.
+    ' Next through the pages, Back from Confirmation only, the close box refused, Cancel quits.
     <Fact>
     Public Sub NextBackCancelAndTheRefusedCloseBox()
         Dim setup As Process = StartSetup(LayOutPackage(Freeware))
@@ -136,7 +136,7 @@ Public Class EngineTests
         Assert.True(Ends(setup))
     End Sub
 
-    ' E3: a wrong name, licence or code shows the false image and keeps Next disabled.
+    ' A wrong name, licence or code shows the false image and keeps Next disabled.
     <Theory>
     <InlineData("Someone", "SBLMF", "bm90IGEgbGljZW5jZQ==")>
     <InlineData("Someone", "20991231", "not base64!")>
@@ -151,7 +151,7 @@ Public Class EngineTests
         NextStays("License Details", "Choose Installation Distination")
     End Sub
 
-    ' E4: Browse takes the chosen folder plus the title; Reset puts back the default.
+    ' Browse takes the chosen folder plus the title; Reset puts back the default.
     <Fact>
     Public Sub BrowseAndResetSetTheDestination()
         Dim home As String = NewFolder()

@@ -20,7 +20,7 @@ Public Class LauncherTests
         Assert.True(Ends(launcher))
     End Sub
 
-    ' L2: a part missing is appended to the crash log after its old text, the crash box shows, and
+    ' A part missing is appended to the crash log after its old text, the crash box shows, and
     ' the launcher quits once it is answered.
     <Fact>
     Public Sub MissingPartIsLoggedAndTheLauncherQuits()
@@ -57,7 +57,7 @@ Public Class LauncherTests
         Assert.DoesNotContain("sbupdate.dll", log)
     End Sub
 
-    ' L1: with every part there the bar fills, the maker starts in the same folder and the
+    ' With every part there the bar fills, the maker starts in the same folder and the
     ' launcher quits.
     <Fact>
     Public Sub AllPartsPresentStartsTheMakerAndQuits()

@@ -98,11 +98,11 @@ Public MustInherit Class MakerSession
 
 End Class
 
-''' <summary>The maker's jobs, M1 to M15.</summary>
+''' <summary>The maker's jobs.</summary>
 Public Class MakerTests
     Inherits MakerSession
 
-    ' M1: the start empties "Your Setup" and removes the leftovers of an earlier run.
+    ' The start empties "Your Setup" and removes the leftovers of an earlier run.
     <Fact>
     Public Sub StartEmptiesYourSetupAndRemovesLeftovers()
         Directory.CreateDirectory(Package)
@@ -119,7 +119,7 @@ Public Class MakerTests
         Next
     End Sub
 
-    ' M2: the borderless window follows the mouse dragged on its background.
+    ' The borderless window follows the mouse dragged on its background.
     <Fact>
     Public Sub DraggingTheBackgroundMovesTheWindow()
         StartMaker()
@@ -151,7 +151,7 @@ Public Class MakerTests
         Run("xdotool", "mouseup 1")
     End Sub
 
-    ' M3: the minimise and close pictures change under the mouse and when pressed; close quits.
+    ' The minimise and close pictures change under the mouse and when pressed; close quits.
     <Fact>
     Public Sub MinimiseAndCloseButtonsShowHoverAndPressImages()
         Dim maker As Process = StartMaker()
@@ -171,7 +171,7 @@ Public Class MakerTests
         Assert.True(Ends(maker))
     End Sub
 
-    ' M4: each preview button shows its example background; only Installing shows the bar's place.
+    ' Each preview button shows its example background; only Installing shows the bar's place.
     <Fact>
     Public Sub PreviewButtonsShowTheirExampleBackground()
         StartMaker()
@@ -190,7 +190,7 @@ Public Class MakerTests
         Next
     End Sub
 
-    ' M5: About opens Form4 here (no C:\Windows\System32\dwmapi.dll), and OK closes it.
+    ' About opens Form4 here (no C:\Windows\System32\dwmapi.dll), and OK closes it.
     <Fact>
     Public Sub AboutShowsTheVersionAndOkClosesIt()
         StartMaker()
@@ -202,7 +202,7 @@ Public Class MakerTests
         WaitGone("About SetupBox")
     End Sub
 
-    ' M6: Launch License Manager starts it; once it is missing, the failure is logged.
+    ' Launch License Manager starts it; once it is missing, the failure is logged.
     <Fact>
     Public Sub LaunchLicenseManagerStartsItOrLogsItsAbsence()
         StartMaker()
@@ -218,7 +218,7 @@ Public Class MakerTests
         Assert.Single(Logged(Folder, " - Opening License Manager - sbm - "))
     End Sub
 
-    ' M7: each background picker copies the picture under its page's name and is used up.
+    ' Each background picker copies the picture under its page's name and is used up.
     <Fact>
     Public Sub BackgroundPickersCopyThePictureOnce()
         StartMaker()
@@ -236,7 +236,7 @@ Public Class MakerTests
         Assert.Empty(Named("Select Images"))
     End Sub
 
-    ' M8: the chosen folder, subfolders included, is copied to Components.
+    ' The chosen folder, subfolders included, is copied to Components.
     <Fact>
     Public Sub FolderOfFilesIsCopiedToComponents()
         StartMaker()
@@ -244,7 +244,7 @@ Public Class MakerTests
         AssertSameFiles(Path.Combine(Home, "files"), Path.Combine(Folder, "Components"))
     End Sub
 
-    ' M9, M10, M11: music, the registry file with its helper, and the extra exe and batch file are
+    ' Music, the registry file with its helper, and the extra exe and batch file are
     ' copied into the package under their fixed names.
     <Fact>
     Public Sub ExtrasAreCopiedUnderTheirPackageNames()
@@ -263,7 +263,7 @@ Public Class MakerTests
         Assert.Equal("content of script.bat", File.ReadAllText(Path.Combine(Package, "sbextb.bat")))
     End Sub
 
-    ' M12: New empties "Your Setup" and makes the pickers usable again.
+    ' New empties "Your Setup" and makes the pickers usable again.
     <Fact>
     Public Sub NewEmptiesThePackageAndFreesThePickers()
         StartMaker()
@@ -277,7 +277,7 @@ Public Class MakerTests
         Assert.True(File.Exists(Path.Combine(Package, "tcwsb.sbpix")))
     End Sub
 
-    ' M13: a full form builds the package; after New a second Build works too.
+    ' A full form builds the package; after New a second Build works too.
     <Fact>
     Public Sub BuildMakesTheEncryptedPackageAndBuildsAgainAfterNew()
         StartMaker()
@@ -310,7 +310,7 @@ Public Class MakerTests
         Assert.Empty(Logged(Folder, " - sbm - "))
     End Sub
 
-    ' M13: with one background missing Build refuses and writes nothing.
+    ' With one background missing Build refuses and writes nothing.
     <Fact>
     Public Sub BuildWithAFlagEmptyAsksForTheFullForm()
         StartMaker()
@@ -328,7 +328,7 @@ Public Class MakerTests
         Assert.True(Directory.Exists(Path.Combine(Folder, "Components")))
     End Sub
 
-    ' M15: a part missing makes Build fail the logged way.
+    ' A part missing makes Build fail the logged way.
     <Fact>
     Public Sub BuildWithAPartMissingIsLogged()
         File.Delete(Path.Combine(Folder, "sb.exe"))
@@ -340,7 +340,7 @@ Public Class MakerTests
         Assert.Single(Logged(Folder, " - Build Button - sbm - "))
     End Sub
 
-    ' M14: Update compares the notice's first line with the running version.
+    ' Update compares the notice's first line with the running version.
     <Theory>
     <InlineData("v2.3", "SetupBox v2.3 is out.")>
     <InlineData("v2.2", "SetupBox v2.2 is up to date.")>
@@ -355,7 +355,7 @@ Public Class MakerTests
         WaitGone(answer)
     End Sub
 
-    ' M14: an address that can't be read is logged.
+    ' An address that can't be read is logged.
     <Fact>
     Public Sub UpdateFromAnUnreadableAddressIsLogged()
         File.WriteAllText(Path.Combine(Folder, "sbupdate.dll"), New Uri(Path.Combine(Home, "no-such-notice.txt")).AbsoluteUri)

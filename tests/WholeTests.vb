@@ -18,7 +18,7 @@ Public Class WholeTests
         Return setup
     End Function
 
-    ' The chain, and E5: every extra of the maker reaches the installed machine, and the files land
+    ' The whole chain: every extra of the maker reaches the installed machine, and the files land
     ' in the default destination byte for byte, over an earlier install.
     <Fact>
     Public Sub BuiltPackageInstallsItsFilesAndRunsItsExtras()
