@@ -156,14 +156,14 @@ Public Class Form1
             Timer4.Stop()
             AiEncryptor1.DecryptFile(Application.StartupPath & "\files.sbfe")
             Timer7.Start()
-            Dim var = Shell(IO.Path.Combine(Application.StartupPath, "Decompiler.exe"), AppWinStyle.NormalFocus)
+            Shell(IO.Path.Combine(Application.StartupPath, "Decompiler.exe"), AppWinStyle.NormalFocus)
         End If
     End Sub
 
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
 
         GlassBar1.value += 1
-        If GlassBar1.value = 200 Then
+        If GlassBar1.value = GlassBar1.Maximum Then
             Timer5.Stop()
             TabControl1.SelectTab(5)
             GlassButton1.Enabled = True
@@ -175,18 +175,18 @@ Public Class Form1
             Timer7.Stop()
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\sbre.exe") Then
-                Dim var = Shell(IO.Path.Combine(Application.StartupPath, "sbre.exe"), AppWinStyle.NormalFocus)
+                Shell(IO.Path.Combine(Application.StartupPath, "sbre.exe"), AppWinStyle.NormalFocus)
             End If
 
             My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\AllOk.txt")
             My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\files.sbf")
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\sbext.exe") Then
-                Dim var = Shell(Application.StartupPath & "\sbext.exe", AppWinStyle.NormalFocus)
+                Shell(Application.StartupPath & "\sbext.exe", AppWinStyle.NormalFocus)
             End If
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\sbextb.bat") Then
-                Dim pdsk As Process = Process.Start(Application.StartupPath & "\sbextb.bat")
+                Process.Start(Application.StartupPath & "\sbextb.bat")
             End If
 
             Timer5.Start()
