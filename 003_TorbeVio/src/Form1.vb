@@ -126,7 +126,7 @@ Public Class Form1
         Try
             ' Shell returns as soon as the process starts and does not wait for it. A missing
             ' executable throws and is logged below.
-            Dim myshell = Shell(Application.StartupPath & "\SetupBox License Manager.exe", AppWinStyle.NormalFocus)
+            Shell(Application.StartupPath & "\SetupBox License Manager.exe", AppWinStyle.NormalFocus)
         Catch ex As Exception
             Dim txtbox As New TextBox
             txtbox.Multiline = True
@@ -438,7 +438,7 @@ Public Class Form1
                                                 ' AllOK.txt, so the timer is started before the
                                                 ' launch.
                                                 Timer1.Start()
-                                                Dim myshell4 = Shell(IO.Path.Combine(Application.StartupPath, "Compiler.exe"), AppWinStyle.MinimizedFocus)
+                                                Shell(IO.Path.Combine(Application.StartupPath, "Compiler.exe"), AppWinStyle.MinimizedFocus)
                                             Else
                                                 MsgBox("Fill Out Full Form First!", MsgBoxStyle.Critical)
                                             End If
