@@ -291,8 +291,8 @@ Public Class Form1
     ''' averages about 20 ticks, or roughly 7 seconds.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim x As New Random
-        Timer1.Interval = x.Next(1, 700)
+        Dim random As New Random
+        Timer1.Interval = random.Next(1, 700)
         ' Adding a step that would push Value past Maximum raises an error that this skips, so
         ' Value stays put and a later, smaller step lands exactly on Maximum.
         On Error Resume Next
@@ -302,7 +302,7 @@ Public Class Form1
             Shell(IO.Path.Combine(Application.StartupPath, "sbm.exe"), vbNormalFocus)
             End
         Else
-            ProgressBar1.Value += x.Next(1, 10)
+            ProgressBar1.Value += random.Next(1, 10)
         End If
     End Sub
 
