@@ -67,8 +67,13 @@ Public Module Desktop
         Return proc
     End Function
 
-    ''' <summary>Ends every program that the tests started, and whatever those started in turn.</summary>
+    ''' <summary>
+    ''' Ends every program that the tests started, and whatever those started in turn, and puts the
+    ''' pointer back in the middle of the screen: with no window manager, keys go to the window
+    ''' under it, and a message box shows there.
+    ''' </summary>
     Public Sub EndAll()
+        Run("xdotool", "mousemove 640 512")
         For Each proc As Process In started
             If Not proc.HasExited Then proc.Kill()
         Next
