@@ -16,7 +16,7 @@ Public Class LauncherTests
     Private Sub CrashBoxShowsAndTheLauncherQuits(ByVal folder As String)
         Dim launcher As Process = Start(Path.Combine(folder, "SetupBox Launcher.exe"), folder)
         WaitFor("Setupbox")
-        Key("Return")
+        Click("OK")
         Assert.True(Ends(launcher))
     End Sub
 
